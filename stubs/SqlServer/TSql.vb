@@ -105,7 +105,7 @@ Public Module TSql
             Dim open = m.Index + m.Length - 1
             Dim close = Matching(s, open)
             Dim inner = s.Substring(open + 1, close - open - 1)
-            Dim asAt = Regex.Matches(inner, "\s+AS\s+", RegexOptions.IgnoreCase).Cast(Of Match)().Last()
+            Dim asAt = Regex.Matches(inner, "(?<=[\s)])AS\s+", RegexOptions.IgnoreCase).Cast(Of Match)().Last()
             Dim expression = TranslateCasts(inner.Substring(0, asAt.Index))
             Dim type = inner.Substring(asAt.Index + asAt.Length).Trim().ToUpperInvariant()
             position = close + 1

@@ -127,7 +127,7 @@ Public Class Tds
         Dim results As List(Of TSql.Result)
         Try
             results = TSql.Execute(sql, parameters)
-        Catch ex As Exception When TypeOf ex Is SqliteException OrElse TypeOf ex Is FormatException
+        Catch ex As Exception
             WriteError(reply, If(ex.InnerException, ex).Message)
             WriteDone(reply, doneToken, 2, 0, 0)
             Return
