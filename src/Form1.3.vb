@@ -249,11 +249,12 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' This is the last field on the first tab. Enter hands focus to the second tab page rather
-    ''' than to a field inside it.
+    ''' This is the last field on the first tab. Enter shows the second tab page and hands focus to
+    ''' the page rather than to a field inside it.
     ''' </summary>
     Private Sub t_history_keydown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles t_history.KeyDown
         If e.KeyCode = Keys.Enter Then
+            TabControl1.SelectedTab = TabPage2
             TabPage2.Focus()
         End If
     End Sub

@@ -250,7 +250,9 @@ Public Class CasePaperTests
             Assert.Same(firstTab(i + 1), f.ActiveControl)
         Next
 
-        f.TabControl1.SelectedTab = f.TabPage2
+        f.t_history.Focus()
+        PressEnter(f.t_history)
+        Assert.Same(f.TabPage2, f.TabControl1.SelectedTab)
         Dim raiseClick = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         raiseClick.Invoke(f.TabControl1, {EventArgs.Empty})
         Assert.Same(f.type1, f.ActiveControl)

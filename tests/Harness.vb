@@ -11,6 +11,7 @@ Public MustInherit Class Harness
     Implements IDisposable
 
     Private Shared server As Process
+    Private Shared database As String
     Protected ReadOnly Messages As New List(Of String)
     Protected Answer As DialogResult = DialogResult.OK
     Private WithEvents dialogs As New Timer With {.Interval = 50}
@@ -22,27 +23,36 @@ Public MustInherit Class Harness
 
     Protected Sub New()
         StopServer()
+        If Listening() Then Throw New InvalidOperationException("Port 1433 is in use (by a stand-in from start.sh?): the tests start their own.")
         Dim standIn = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../stubs/SqlServer/bin/Debug/net10.0/SqlServer.dll")
-        Dim database = IO.Path.Combine(IO.Path.GetTempPath(), "casepaper-test-" & Guid.NewGuid().ToString("N") & ".db")
+        database = IO.Path.Combine(IO.Path.GetTempPath(), "casepaper-test-" & Guid.NewGuid().ToString("N") & ".db")
         server = Process.Start(New ProcessStartInfo("dotnet", """" & standIn & """ """ & database & """") With {.UseShellExecute = False})
         For attempt = 1 To 200
-            Try
-                Using probe As New TcpClient("127.0.0.1", 1433)
-                End Using
+            If Listening() Then
                 dialogs.Start()
                 Return
-            Catch ex As SocketException
-                Threading.Thread.Sleep(50)
-            End Try
+            End If
+            Threading.Thread.Sleep(50)
         Next
         Throw New TimeoutException("the SQL Server stand-in did not start")
     End Sub
+
+    Private Shared Function Listening() As Boolean
+        Try
+            Using probe As New TcpClient("127.0.0.1", 1433)
+            End Using
+            Return True
+        Catch ex As SocketException
+            Return False
+        End Try
+    End Function
 
     Private Shared Sub StopServer()
         If server Is Nothing Then Return
         server.Kill()
         server.WaitForExit()
         server = Nothing
+        IO.File.Delete(database)
         SqlConnection.ClearAllPools()
     End Sub
 
