@@ -93,8 +93,8 @@ Public Class Tds
                 reply.Write(New Byte() {11, 0, 11, 184})
                 WriteDone(reply, &HFD, 0, 0, 0)
             Case &H1 ' SQL batch
-                Dim text = Encoding.Unicode.GetString(message.Data, HeadersLength(message.Data),
-                                                      message.Data.Length - HeadersLength(message.Data))
+                Dim start = HeadersLength(message.Data)
+                Dim text = Encoding.Unicode.GetString(message.Data, start, message.Data.Length - start)
                 Run(reply, text, New List(Of SqliteParameter), &HFD)
             Case &H3 ' RPC: sp_executesql
                 Dim statement As String = Nothing
