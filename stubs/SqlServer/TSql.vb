@@ -84,13 +84,15 @@ Public Module TSql
     End Function
 
     ''' <summary>
-    ''' T-SQL to SQLite: dbo. goes, IDENTITY becomes AUTOINCREMENT, varchar compares without case
-    ''' (SQL Server's default collation), CAST to FLOAT or DATETIME becomes TOFLOAT or TODATETIME,
-    ''' and a text compared with such a datetime is converted to a datetime first.
+    ''' T-SQL to SQLite: dbo. goes, IDENTITY becomes AUTOINCREMENT, a varchar column refuses a
+    ''' longer value and compares without case (SQL Server's default collation), CAST to FLOAT or
+    ''' DATETIME becomes TOFLOAT or TODATETIME, and a text compared with such a datetime is
+    ''' converted to a datetime first.
     ''' </summary>
     Public Function Translate(sql As String) As String
         Dim s = Regex.Replace(sql, "\[?\bdbo\]?\.", "", RegexOptions.IgnoreCase)
         s = Regex.Replace(s, "\bint\s+IDENTITY\s*\(\s*1\s*,\s*1\s*\)\s+PRIMARY\s+KEY", "INTEGER PRIMARY KEY AUTOINCREMENT", RegexOptions.IgnoreCase)
+        s = Regex.Replace(s, "\b(?!AS\b)(\w+)(\s+varchar\s*\(\s*(\d+)\s*\))", "$1$2 CHECK (length($1) <= $3)", RegexOptions.IgnoreCase)
         s = Regex.Replace(s, "\bvarchar\s*\(\s*\d+\s*\)", "$0 COLLATE NOCASE", RegexOptions.IgnoreCase)
         Return TranslateCasts(s)
     End Function
