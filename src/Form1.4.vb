@@ -240,6 +240,9 @@ Partial Public Class Form1
             End If
         Catch ex As Exception
             MsgBox(ex.ToString)
+            ' A failed save keeps the form as typed, so nothing entered is lost.
+            SQLConn.Close()
+            Exit Sub
         End Try
         ' Refills the data set after an insert or update. Button2 reloads the grid, which is
         ' filled by display_info.
@@ -273,19 +276,23 @@ Partial Public Class Form1
         ' Both No and Cancel land in the Else branch and only clear the selection.
         x = MsgBox("Are you sure you want to delete the selected record ", MsgBoxStyle.Question + MsgBoxStyle.YesNoCancel, "Confirm Delete")
         If x = vbYes Then
-            ' The grid row is removed before the database delete, and the row index was set by the
-            ' last cell click.
-            DataGridView1.Rows.RemoveAt(index)
             If sid <> 0 Then
-                Call Conn_Dbase()
-                Dim cmd As New SqlCommand("delete from data where id=" & Integer.Parse(sid), SQLConn)
-                cmd.ExecuteNonQuery()
-                cmd.Dispose()
-                SQLConn.Dispose()
-                SQLConn.Close()
-                ' Resetting sid makes the next Save an insert rather than an update of the deleted
-                ' id.
-                sid = 0
+                Try
+                    Call Conn_Dbase()
+                    Dim cmd As New SqlCommand("delete from data where id=" & Integer.Parse(sid), SQLConn)
+                    cmd.ExecuteNonQuery()
+                    ' The grid row goes once the record is gone; the row index was set by the last
+                    ' cell click.
+                    DataGridView1.Rows.RemoveAt(index)
+                    cmd.Dispose()
+                    SQLConn.Dispose()
+                    SQLConn.Close()
+                    ' Resetting sid makes the next Save an insert rather than an update of the
+                    ' deleted id.
+                    sid = 0
+                Catch ex As Exception
+                    MsgBox(ex.ToString)
+                End Try
             End If
             index = -1
         Else
@@ -480,6 +487,9 @@ Partial Public Class Form1
 
     Private Sub Panel2_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel2.Paint
         t_regno.Focus()
+        ' Only the first paint, as the form shows, puts the cursor in Reg No; later repaints leave
+        ' it in the field being typed in.
+        RemoveHandler Panel2.Paint, AddressOf Panel2_Paint
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
@@ -506,13 +516,9 @@ Partial Public Class Form1
         'to choose one particular day and view records of that particular day
         Dim l As String = DateTimePicker1.Value.ToString
         Dim x As Date
-        Dim y As String
         ' Converting the picker value to text and back to a Date uses the current culture both
         ' ways, so the day stays the same.
         x = l
-        ' The short date string keeps only the day, so the time of day set in the picker has no
-        ' effect on the filter.
-        y = x.ToShortDateString()
         DataGridView1.Rows.Clear()
         DataGridView1.Refresh()
         Dim row As Integer
@@ -526,9 +532,9 @@ Partial Public Class Form1
             ' FLOOR drops the time and every row of the chosen day matches, e.g. 6 PM is .75 of a
             ' day and becomes midnight of that day.
             com = New SqlCommand("select id,regno,date,name,doa,dod,diagnosis,operation from data where CAST(FLOOR(CAST(date as FLOAT))AS DATETIME)=@day", SQLConn)
-            ' @day is sent as the short date text with no time part, and the server converts it to
-            ' a datetime for the comparison.
-            com.Parameters.Add("@day", SqlDbType.VarChar).Value = y
+            ' @day goes as a datetime at midnight of the picked day, so the time of day set in the
+            ' picker has no effect and the server reads no date text in the client's order.
+            com.Parameters.Add("@day", SqlDbType.DateTime).Value = x.Date
             reader = com.ExecuteReader
             If reader.HasRows = True Then
                 While reader.Read

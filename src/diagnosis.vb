@@ -64,8 +64,12 @@ Public Class diagnosis
                 cmd1.ExecuteNonQuery()
             End If
         Catch ex As Exception : MsgBox(ex.ToString())
+            ' A failed save keeps the name as typed.
+            SQLConn.Close() : Exit Sub
         End Try
         Me.Diagnosis1TableAdapter.Fill(Me.DoctorDataSet3.diagnosis1)
+        ' The grid is filled by hand, so it is listed again to show the saved name.
+        display_info()
         clearinfo()
         SQLConn.Close()
     End Sub
@@ -77,18 +81,21 @@ Public Class diagnosis
         Else
             ' Only Yes deletes; No and Cancel both leave the record in place.
             If MsgBox("Are you sure you want to delete the selected record ", vbQuestion + vbYesNoCancel, "Confirm Delete") = vbYes Then
-                ' The grid row is removed before the database delete, using the index saved by
-                ' CellClick.
-                DataGridView1.Rows.RemoveAt(index)
                 If sid = 0 Then
                 Else
-                    Conn_Dbase()
-                    Dim SQLComm1 = New SqlClient.SqlCommand("delete from diagnosis1 where id=" & Int32.Parse(sid) & "", SQLConn)
-                    SQLComm1.ExecuteNonQuery()
-                    SQLComm1.Dispose()
-                    SQLConn.Dispose()
-                    SQLConn.Close()
-                    sid = 0
+                    Try
+                        Conn_Dbase()
+                        Dim SQLComm1 = New SqlClient.SqlCommand("delete from diagnosis1 where id=" & Int32.Parse(sid) & "", SQLConn)
+                        SQLComm1.ExecuteNonQuery()
+                        ' The grid row goes once the record is gone, using the index saved by
+                        ' CellClick.
+                        DataGridView1.Rows.RemoveAt(index)
+                        SQLComm1.Dispose()
+                        SQLConn.Dispose()
+                        SQLConn.Close()
+                        sid = 0
+                    Catch ex As Exception : MsgBox(ex.ToString())
+                    End Try
                 End If
                 index = -1
             Else

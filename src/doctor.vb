@@ -131,10 +131,15 @@ Public Class doctor
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            ' A failed save keeps the fields as typed.
+            SQLConn.Close()
+            Exit Sub
         End Try
 
         Me.DoctorTableAdapter.Fill(Me.DoctorDataSet1.doctor)
 
+        ' The grid is filled by hand, so it is listed again to show the saved doctor.
+        display_info()
         clearinfo()
 
         SQLConn.Close()
@@ -147,17 +152,21 @@ Public Class doctor
         Else
             'display message box if truth then proceed delete process
             If MsgBox("Are you sure you want to delete the selected record ", MsgBoxStyle.Question Or MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.OkCancel, "Confirm Delete") = MsgBoxResult.Yes Then
-                'delete the selected row 
-                DataGridView1.Rows.RemoveAt(index)
                 If sid = 0 Then
                 Else
-                    Conn_Dbase()
-                    Dim cmd As New SqlCommand("delete from doctor where id=" & Integer.Parse(sid), SQLConn)
-                    cmd.ExecuteNonQuery()
-                    cmd.Dispose()
-                    SQLConn.Dispose()
-                    SQLConn.Close()
-                    sid = 0
+                    Try
+                        Conn_Dbase()
+                        Dim cmd As New SqlCommand("delete from doctor where id=" & Integer.Parse(sid), SQLConn)
+                        cmd.ExecuteNonQuery()
+                        'delete the selected row once the record is gone
+                        DataGridView1.Rows.RemoveAt(index)
+                        cmd.Dispose()
+                        SQLConn.Dispose()
+                        SQLConn.Close()
+                        sid = 0
+                    Catch ex As Exception
+                        MsgBox(ex.ToString)
+                    End Try
                 End If
                 index = -1
 

@@ -169,6 +169,9 @@ Public Class dose
         Catch ex As Exception
 
             MsgBox(ex.ToString)
+            ' A failed save keeps the dose as typed.
+            SQLConn.Close()
+            Exit Sub
 
         End Try
 
@@ -202,15 +205,19 @@ Public Class dose
 
                 Else
 
-                    Conn_Dbase()
+                    Try
+                        Conn_Dbase()
 
-                    Dim d_comobj As New SqlClient.SqlCommand("delete from dose where id=" & Integer.Parse(sid), SQLConn)
-                    d_comobj.ExecuteNonQuery()
+                        Dim d_comobj As New SqlClient.SqlCommand("delete from dose where id=" & Integer.Parse(sid), SQLConn)
+                        d_comobj.ExecuteNonQuery()
 
-                    d_comobj.Dispose()
-                    SQLConn.Dispose()
-                    SQLConn.Close()
-                    sid = 0
+                        d_comobj.Dispose()
+                        SQLConn.Dispose()
+                        SQLConn.Close()
+                        sid = 0
+                    Catch ex As Exception
+                        MsgBox(ex.ToString)
+                    End Try
 
                 End If
 

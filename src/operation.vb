@@ -63,9 +63,14 @@ Public Class operation
             End If
         Catch ex As Exception
             MsgBox(ex.ToString())
+            ' A failed save keeps the name as typed.
+            SQLConn.Close()
+            Exit Sub
         End Try
         SQLConn.Close()
         Me.OperationTableAdapter.Fill(Me.DoctorDataSet4.operation)
+        ' The grid is filled by hand, so it is listed again to show the saved name.
+        display_info()
         clearinfo()
     End Sub
 
@@ -73,11 +78,16 @@ Public Class operation
         If sid = 0 Then
             MsgBox("Please,select record to delete", vbInformation, "Operation")
         ElseIf MsgBox("Are you sure you want to delete the selected record ", vbQuestion + vbYesNoCancel, "Confirm Delete") = vbYes Then
-            DataGridView1.Rows.RemoveAt(index)
-            Conn_Dbase()
-            Dim cmd = New SqlClient.SqlCommand("delete from operation where id=@id", SQLConn)
-            cmd.Parameters.Add("@id", SqlDbType.Int).Value = sid
-            cmd.ExecuteNonQuery()
+            Try
+                Conn_Dbase()
+                Dim cmd = New SqlClient.SqlCommand("delete from operation where id=@id", SQLConn)
+                cmd.Parameters.Add("@id", SqlDbType.Int).Value = sid
+                cmd.ExecuteNonQuery()
+                ' The grid row goes once the record is gone.
+                DataGridView1.Rows.RemoveAt(index)
+            Catch ex As Exception
+                MsgBox(ex.ToString())
+            End Try
             SQLConn.Close()
             Me.OperationTableAdapter.Fill(Me.DoctorDataSet4.operation)
         End If

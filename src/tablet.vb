@@ -122,8 +122,11 @@ Public Class tablet
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            ' A failed save keeps the name as typed.
+            SQLConn.Close()
+            Exit Sub
         End Try
-        ' Runs even when the save failed, and clearinfo puts the form back into insert mode.
+        ' After a save, clearinfo puts the form back into insert mode.
         Me.TabletTableAdapter.Fill(Me.DoctorDataSet6.tablet)
         display_info()
         clearinfo()
@@ -138,18 +141,22 @@ Public Class tablet
             Exit Sub
         End If
         If MsgBox("Are you sure you want to delete the selected record ", MsgBoxStyle.Question + MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.OkCancel, "Confirm Delete") = MsgBoxResult.Yes Then
-            DataGridView1.Rows.RemoveAt(index)
-
             If sid = 0 Then
             Else
-                Conn_Dbase()
-                Dim cmd As SqlClient.SqlCommand
-                cmd = New SqlClient.SqlCommand("delete from tablet where id=" & Integer.Parse(sid), SQLConn)
-                cmd.ExecuteNonQuery()
-                cmd.Dispose()
-                SQLConn.Dispose()
-                SQLConn.Close()
-                sid = 0
+                Try
+                    Conn_Dbase()
+                    Dim cmd As SqlClient.SqlCommand
+                    cmd = New SqlClient.SqlCommand("delete from tablet where id=" & Integer.Parse(sid), SQLConn)
+                    cmd.ExecuteNonQuery()
+                    ' The grid row goes once the record is gone.
+                    DataGridView1.Rows.RemoveAt(index)
+                    cmd.Dispose()
+                    SQLConn.Dispose()
+                    SQLConn.Close()
+                    sid = 0
+                Catch ex As Exception
+                    MsgBox(ex.ToString)
+                End Try
             End If
             index = -1
         Else

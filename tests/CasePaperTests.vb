@@ -64,6 +64,14 @@ Public Class CasePaperTests
         Assert.Equal("2", f.t_id.Text)
         Assert.Equal(2, Rows("select id from report").Rows(0)(0))
         Assert.Empty(Messages)
+
+        ' A value too long for its column is refused, and the form keeps what was typed.
+        f.t_name.Text = "Ravi"
+        f.t_regno.Text = New String("9"c, 51)
+        Click(f.Button1)
+        Assert.Single(Messages)
+        Assert.Equal("Ravi", f.t_name.Text)
+        Assert.Equal(1, Rows("select id from data").Rows.Count)
     End Sub
 
     <Fact>
@@ -133,12 +141,20 @@ Public Class CasePaperTests
         Assert.Equal(2, Rows("select id from data").Rows.Count)
         Assert.Equal(2, GridColumn(f.DataGridView1, 3).Count)
 
+        ' A delete that the database refuses keeps the record and its grid row.
+        RefuseDeletes("data", True)
         ClickRow(f.DataGridView1, 0)
         Answer = DialogResult.Yes
         Click(f.Button3)
+        Assert.Equal(2, Rows("select id from data").Rows.Count)
+        Assert.Equal({"Asha", "Ravi"}, GridColumn(f.DataGridView1, 3))
+        RefuseDeletes("data", False)
+
+        ClickRow(f.DataGridView1, 0)
+        Click(f.Button3)
         Assert.Equal({"Ravi"}, Rows("select name from data").Rows.Cast(Of DataRow)().Select(Function(r) r(0)))
         Assert.Equal({"Ravi"}, GridColumn(f.DataGridView1, 3))
-        Assert.Equal(2, Messages.Count)
+        Assert.Equal(4, Messages.Count)
     End Sub
 
     <Fact>
@@ -179,12 +195,19 @@ Public Class CasePaperTests
 
         f.RadioButton1.Checked = True
         Assert.True(f.GroupBox1.Enabled)
-        f.DateTimePicker1.Value = Day.Date.AddHours(12)
-        Assert.Equal({"Morning", "Evening"}, GridColumn(f.DataGridView1, 3))
+        ' A client that writes dates day first: the server still gets the picked day.
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        Try
+            f.DateTimePicker1.Value = Day.Date.AddHours(12)
+            Assert.Equal({"Morning", "Evening"}, GridColumn(f.DataGridView1, 3))
 
-        f.DateTimePicker1.Value = Day.AddDays(10)
-        Assert.Empty(GridColumn(f.DataGridView1, 3))
-        Assert.Empty(Messages)
+            f.DateTimePicker1.Value = Day.AddDays(10)
+            Assert.Empty(GridColumn(f.DataGridView1, 3))
+            Assert.Empty(Messages)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
     End Sub
 
     <Fact>

@@ -85,6 +85,14 @@ Public MustInherit Class Harness
         End Using
     End Sub
 
+    ''' <summary>
+    ''' While refuse is True the database refuses every delete from table, as SQL Server does for
+    ''' a row that a constraint still holds; the stand-in runs SQLite, so this is a SQLite trigger.
+    ''' </summary>
+    Protected Shared Sub RefuseDeletes(table As String, refuse As Boolean)
+        Exec(If(refuse, "create trigger refuse_delete before delete on " & table & " begin select raise(abort, 'The record is in use.'); end", "drop trigger refuse_delete"))
+    End Sub
+
     Protected Shared Function Rows(sql As String) As DataTable
         Dim table As New DataTable
         Using conn As New SqlConnection(Global.casepaper.My.MySettings.Default.doctorConnectionString)

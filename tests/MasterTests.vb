@@ -6,9 +6,9 @@ Public Class MasterTests
     Inherits Harness
 
     ''' <summary>
-    ''' Saves two names, lists them, opens the second and renames it, then tries Delete with
-    ''' nothing opened, with No and with Yes on the first, and Clear; Enter in the name field
-    ''' moves to nextField.
+    ''' Saves two names, lists them, opens the second and renames it, tries a name too long to
+    ''' save, then tries Delete with nothing opened, with No, refused and with Yes on the first,
+    ''' and Clear; Enter in the name field moves to nextField.
     ''' </summary>
     Private Sub RoundTrip(id As TextBox, name As Control, nextField As Control, save As Button, delete As Button,
                           clear As Button, all As Button, grid As DataGridView, table As String, column As String,
@@ -30,6 +30,15 @@ Public Class MasterTests
         name.Text = "second renamed"
         save.PerformClick()
         Assert.Equal({"first", "second renamed"}, names())
+        Assert.Equal({"first", "second renamed"}, GridColumn(grid, 1))
+
+        ' A name too long for its column is refused, and the form keeps it.
+        name.Text = New String("x"c, 501)
+        save.PerformClick()
+        Assert.Equal(501, name.Text.Length)
+        Assert.Equal({"first", "second renamed"}, names())
+        Assert.Single(Messages)
+        Messages.Clear()
 
         delete.PerformClick()
         Assert.Equal({"Please,select record to delete"}, Messages)
@@ -38,12 +47,19 @@ Public Class MasterTests
         Answer = DialogResult.No
         delete.PerformClick()
         Assert.Equal({"first", "second renamed"}, names())
+        ' A delete that the database refuses keeps the record and its grid row.
+        RefuseDeletes(table, True)
         ClickRow(grid, 0, content)
         Answer = DialogResult.Yes
         delete.PerformClick()
+        Assert.Equal({"first", "second renamed"}, names())
+        Assert.Equal({"first", "second renamed"}, GridColumn(grid, 1))
+        RefuseDeletes(table, False)
+        ClickRow(grid, 0, content)
+        delete.PerformClick()
         Assert.Equal({"second renamed"}, names())
         Assert.Equal({"second renamed"}, GridColumn(grid, 1))
-        Assert.Equal(3, Messages.Count)
+        Assert.Equal(5, Messages.Count)
 
         ClickRow(grid, 0, content)
         clear.PerformClick()
