@@ -292,6 +292,7 @@ Partial Public Class Form1
                     sid = 0
                 Catch ex As Exception
                     MsgBox(ex.ToString)
+                    SQLConn.Close()
                 End Try
             End If
             index = -1
@@ -365,6 +366,7 @@ Partial Public Class Form1
             SQLConn.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+            SQLConn.Close()
         End Try
     End Sub
 
@@ -470,6 +472,7 @@ Partial Public Class Form1
             SQLConn.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+            SQLConn.Close()
         End Try
         t_regno.Focus()
     End Sub
@@ -554,6 +557,7 @@ Partial Public Class Form1
             SQLConn.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+            SQLConn.Close()
         End Try
 
     End Sub

@@ -90,6 +90,7 @@ Partial Public Class Form1
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            SQLConn.Close()
         End Try
     End Sub
 

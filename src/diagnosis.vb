@@ -95,6 +95,7 @@ Public Class diagnosis
                         SQLConn.Close()
                         sid = 0
                     Catch ex As Exception : MsgBox(ex.ToString())
+                        SQLConn.Close()
                     End Try
                 End If
                 index = -1
@@ -130,6 +131,7 @@ Public Class diagnosis
             End If
             SQLConn.Close()
         Catch ex As Exception : MsgBox(ex.ToString())
+            SQLConn.Close()
         End Try
     End Sub
 
@@ -167,6 +169,7 @@ Public Class diagnosis
                 SQLConn.Close()
             End If
         Catch ex As Exception : MsgBox(ex.ToString())
+            SQLConn.Close()
         End Try
         t_diagnosisname.Focus()
     End Sub

@@ -166,6 +166,7 @@ Public Class doctor
                         sid = 0
                     Catch ex As Exception
                         MsgBox(ex.ToString)
+                        SQLConn.Close()
                     End Try
                 End If
                 index = -1
@@ -215,6 +216,7 @@ Public Class doctor
             SQLConn.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+            SQLConn.Close()
         End Try
 
 
@@ -270,6 +272,7 @@ Public Class doctor
         Catch ex As Exception
 
             MsgBox(ex.ToString)
+            SQLConn.Close()
 
         End Try
 

@@ -105,6 +105,7 @@ Public Class dose
         Catch ex As Exception
 
             MsgBox(ex.ToString)
+            SQLConn.Close()
 
         End Try
 
@@ -217,6 +218,7 @@ Public Class dose
                         sid = 0
                     Catch ex As Exception
                         MsgBox(ex.ToString)
+                        SQLConn.Close()
                     End Try
 
                 End If
@@ -302,6 +304,7 @@ Public Class dose
         Catch ex As Exception
 
             MsgBox(ex.ToString)
+            SQLConn.Close()
 
         End Try
 

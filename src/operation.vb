@@ -110,6 +110,7 @@ Public Class operation
             SQLConn.Close()
         Catch ex As Exception
             MsgBox(ex.ToString())
+            SQLConn.Close()
         End Try
     End Sub
 
@@ -136,6 +137,7 @@ Public Class operation
             SQLConn.Close()
         Catch ex As Exception
             MsgBox(ex.ToString())
+            SQLConn.Close()
         End Try
         t_operationname.Focus()
     End Sub

@@ -71,6 +71,7 @@ Public Class tablet
             SQLConn.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+            SQLConn.Close()
         End Try
     End Sub
 
@@ -156,6 +157,7 @@ Public Class tablet
                     sid = 0
                 Catch ex As Exception
                     MsgBox(ex.ToString)
+                    SQLConn.Close()
                 End Try
             End If
             index = -1
@@ -221,6 +223,7 @@ Public Class tablet
             SQLConn.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+            SQLConn.Close()
         End Try
         txt_tnm.Focus()
     End Sub
