@@ -8,7 +8,7 @@ Partial Public Class Form1
     ''' Fills an empty month box with the current month, then reselects the index that matches the
     ''' shown month name.
     ''' </summary>
-    Public Sub selectedindexchek()
+    Public Sub selectedindexcheck()
         Dim m As String
         m = ComboBox1.Text
         If m = "" Then
@@ -57,27 +57,27 @@ Partial Public Class Form1
             ' SelectedIndex is zero-based, so adding 1 gives the SQL month number; index 2 queries
             ' MONTH(typedate)=3, March. The year always comes from the server's GETDATE(), so only
             ' the current year is listed.
-            Dim c = "select id,regno,date,name,doa,dod,diagnosis,operation from data where YEAR(typedate)=YEAR(GETDATE()) and MONTH(typedate)=" & ComboBox1.SelectedIndex + 1 & ""
+            Dim sql = "select id,regno,date,name,doa,dod,diagnosis,operation from data where YEAR(typedate)=YEAR(GETDATE()) and MONTH(typedate)=" & ComboBox1.SelectedIndex + 1
 
-            Dim b As New SqlCommand(c, SQLConn)
-            Dim a As SqlDataReader
+            Dim com As New SqlCommand(sql, SQLConn)
+            Dim reader As SqlDataReader
             Dim i As Integer = 0
-            a = b.ExecuteReader
+            reader = com.ExecuteReader
 
             ' With no matching rows the grid is simply left empty.
-            If a.HasRows Then
-                While a.Read
+            If reader.HasRows Then
+                While reader.Read
                     DataGridView1.Rows.Add()
                     ' Cells 0 to 7 follow the column order of the select list, so both must change
                     ' together. A NULL column yields DBNull, whose ToString is an empty string.
-                    DataGridView1.Rows(i).Cells(0).Value = a(0).ToString
-                    DataGridView1.Rows(i).Cells(1).Value = a(1).ToString
-                    DataGridView1.Rows(i).Cells(2).Value = a(2).ToString
-                    DataGridView1.Rows(i).Cells(3).Value = a(3).ToString
-                    DataGridView1.Rows(i).Cells(4).Value = a(4).ToString
-                    DataGridView1.Rows(i).Cells(5).Value = a(5).ToString
-                    DataGridView1.Rows(i).Cells(6).Value = a(6).ToString
-                    DataGridView1.Rows(i).Cells(7).Value = a(7).ToString
+                    DataGridView1.Rows(i).Cells(0).Value = reader(0).ToString
+                    DataGridView1.Rows(i).Cells(1).Value = reader(1).ToString
+                    DataGridView1.Rows(i).Cells(2).Value = reader(2).ToString
+                    DataGridView1.Rows(i).Cells(3).Value = reader(3).ToString
+                    DataGridView1.Rows(i).Cells(4).Value = reader(4).ToString
+                    DataGridView1.Rows(i).Cells(5).Value = reader(5).ToString
+                    DataGridView1.Rows(i).Cells(6).Value = reader(6).ToString
+                    DataGridView1.Rows(i).Cells(7).Value = reader(7).ToString
                     i = i + 1
 
 
@@ -103,7 +103,7 @@ Partial Public Class Form1
                 ' Setting the month index can raise SelectedIndexChanged, which reloads the grid
                 ' for that month.
                 ComboBox1.SelectedIndex = Now.Month - 1
-                Call selectedindexchek()
+                Call selectedindexcheck()
             Else
                 GroupBox2.Enabled = False
             End If

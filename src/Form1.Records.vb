@@ -11,7 +11,7 @@ Partial Public Class Form1
 
 #Region "autofill"
 
-    Sub addtreferredbydr()
+    Sub addtoreferredbydr()
         Call Conn_Dbase()
         ' The type text must match the values stored in doctor.type exactly, or the list stays
         ' unchanged.
@@ -73,7 +73,7 @@ Partial Public Class Form1
 
 
     End Sub
-    Sub addtoopearation()
+    Sub addtooperation()
         Call Conn_Dbase()
         ' As with the doctor lists, an empty operation table leaves the current items in place.
         Dim com As New SqlCommand("SELECT name FROM operation", SQLConn)
@@ -128,11 +128,11 @@ Partial Public Class Form1
         type1.Checked = True
         ' Each list loader opens and closes its own connection through Conn_Dbase.
         addtounderdr()
-        addtreferredbydr()
+        addtoreferredbydr()
         addsurgeondr()
         addanaesthetistdr()
         addtodiagnosis()
-        addtoopearation()
+        addtooperation()
         SQLConn.Close()
     End Sub
 
@@ -272,10 +272,10 @@ Partial Public Class Form1
             MsgBox("Please,select record to delete", MsgBoxStyle.Information, "Case Paper Register")
             Exit Sub
         End If
-        Dim x As Long
+        Dim result As Long
         ' Both No and Cancel land in the Else branch and only clear the selection.
-        x = MsgBox("Are you sure you want to delete the selected record ", MsgBoxStyle.Question + MsgBoxStyle.YesNoCancel, "Confirm Delete")
-        If x = vbYes Then
+        result = MsgBox("Are you sure you want to delete the selected record ", MsgBoxStyle.Question + MsgBoxStyle.YesNoCancel, "Confirm Delete")
+        If result = vbYes Then
             If sid <> 0 Then
                 Try
                     Call Conn_Dbase()
@@ -507,11 +507,11 @@ Partial Public Class Form1
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         'reload the combobox lists from the database
         Call addtounderdr()
-        Call addtreferredbydr()
+        Call addtoreferredbydr()
         Call addsurgeondr()
         Call addanaesthetistdr()
         Call addtodiagnosis()
-        Call addtoopearation()
+        Call addtooperation()
         Call clearinfo()
     End Sub
 

@@ -29,7 +29,7 @@ Partial Class diagnosis
         Me.Button1 = New System.Windows.Forms.Button()
         Me.t_diagnosisname = New System.Windows.Forms.TextBox()
         Me.Label2 = New System.Windows.Forms.Label()
-        Me.t_dianosisis = New System.Windows.Forms.TextBox()
+        Me.t_diagnosisid = New System.Windows.Forms.TextBox()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.DataGridView1 = New System.Windows.Forms.DataGridView()
         Me.dig_id = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -94,14 +94,14 @@ Partial Class diagnosis
         Me.Label2.TabIndex = 12
         Me.Label2.Text = "Diagnosis :"
         '
-        't_dianosisis
+        't_diagnosisid
         '
-        Me.t_dianosisis.Enabled = False
-        Me.t_dianosisis.Location = New System.Drawing.Point(140, 48)
-        Me.t_dianosisis.Margin = New System.Windows.Forms.Padding(4)
-        Me.t_dianosisis.Name = "t_dianosisis"
-        Me.t_dianosisis.Size = New System.Drawing.Size(84, 26)
-        Me.t_dianosisis.TabIndex = 11
+        Me.t_diagnosisid.Enabled = False
+        Me.t_diagnosisid.Location = New System.Drawing.Point(140, 48)
+        Me.t_diagnosisid.Margin = New System.Windows.Forms.Padding(4)
+        Me.t_diagnosisid.Name = "t_diagnosisid"
+        Me.t_diagnosisid.Size = New System.Drawing.Size(84, 26)
+        Me.t_diagnosisid.TabIndex = 11
         '
         'Label1
         '
@@ -189,7 +189,7 @@ Partial Class diagnosis
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.t_diagnosisname)
         Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me.t_dianosisis)
+        Me.Controls.Add(Me.t_diagnosisid)
         Me.Controls.Add(Me.Label1)
         Me.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
@@ -210,7 +210,7 @@ Partial Class diagnosis
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents t_diagnosisname As System.Windows.Forms.TextBox
     Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents t_dianosisis As System.Windows.Forms.TextBox
+    Friend WithEvents t_diagnosisid As System.Windows.Forms.TextBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
     Friend WithEvents DoctorDataSet3 As casepaper.doctorDataSet3

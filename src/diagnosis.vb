@@ -26,11 +26,11 @@ Public Class diagnosis
     ''' Resets to new-entry mode and shows the next id. The return value is never set.
     ''' </summary>
     Private Function clearinfo() As Integer
-        Conn_Dbase() : t_dianosisis.Text = "" : t_diagnosisname.Text = "" : t_diagnosisname.Focus() : t_dianosisis.Text = get_id()
+        Conn_Dbase() : t_diagnosisid.Text = "" : t_diagnosisname.Text = "" : t_diagnosisname.Focus() : t_diagnosisid.Text = get_id()
         sid = 0 : : index = -1
         SQLConn.Close()
     End Function
-    Private Sub t_dianosisis_keydown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles t_dianosisis.KeyDown
+    Private Sub t_diagnosisid_keydown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles t_diagnosisid.KeyDown
         If e.KeyCode = 13 Then
             t_diagnosisname.Focus()
         End If
@@ -45,7 +45,7 @@ Public Class diagnosis
 
     Private Sub diagnosis_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Diagnosis1TableAdapter.Fill(Me.DoctorDataSet3.diagnosis1)
-        Conn_Dbase() : t_dianosisis.Text = get_id() : t_diagnosisname.Focus() : SQLConn.Close()
+        Conn_Dbase() : t_diagnosisid.Text = get_id() : t_diagnosisname.Focus() : SQLConn.Close()
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -59,7 +59,7 @@ Public Class diagnosis
             Else
                 ' The id comes from the Id box, which CellClick filled from the database row.
                 ' Non-numeric text makes Parse throw, and the Catch shows that message.
-                Dim cmd1 = New SqlClient.SqlCommand("update diagnosis1 set name=@name where id=" & Int32.Parse(t_dianosisis.Text) & "", SQLConn)
+                Dim cmd1 = New SqlClient.SqlCommand("update diagnosis1 set name=@name where id=" & Int32.Parse(t_diagnosisid.Text) & "", SQLConn)
                 cmd1.Parameters.Add("@name", SqlDbType.VarChar).Value = t_diagnosisname.Text.Trim().ToString()
                 cmd1.ExecuteNonQuery()
             End If
@@ -104,13 +104,13 @@ Public Class diagnosis
             End If
             clearinfo()
             t_diagnosisname.Focus()
-            t_dianosisis.Text = get_id()
+            t_diagnosisid.Text = get_id()
             Me.Diagnosis1TableAdapter.Fill(Me.DoctorDataSet3.diagnosis1)
         End If
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        Conn_Dbase() : t_diagnosisname.Text = "" : t_diagnosisname.Focus() : t_dianosisis.Text = get_id()
+        Conn_Dbase() : t_diagnosisname.Text = "" : t_diagnosisname.Focus() : t_diagnosisid.Text = get_id()
         sid = 0 : index = -1
         SQLConn.Close()
     End Sub
@@ -162,7 +162,7 @@ Public Class diagnosis
                 Dim rd = cmd.ExecuteReader()
                 If rd.HasRows Then
                     While rd.Read()
-                        t_dianosisis.Text = rd.Item(0).ToString
+                        t_diagnosisid.Text = rd.Item(0).ToString
                         t_diagnosisname.Text = rd.Item(1).ToString
                     End While
                 End If
@@ -185,8 +185,8 @@ Public Class diagnosis
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         display_info()
-        t_dianosisis.Text = "" : t_diagnosisname.Text = ""
-        t_diagnosisname.Focus() : t_dianosisis.Text = get_id()
+        t_diagnosisid.Text = "" : t_diagnosisname.Text = ""
+        t_diagnosisname.Focus() : t_diagnosisid.Text = get_id()
         sid = 0 : index = -1
 
     End Sub

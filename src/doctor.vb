@@ -15,29 +15,27 @@ Public Class doctor
     Dim index As Integer = -1
 
     Private Function get_id() As Integer
-        ' This local sid hides the form-level one, so fetching the next id never switches the form
-        ' between insert and update.
-        Dim sid As Integer = 0
+        Dim id As Integer = 0
 
         Conn_Dbase()
 
         ' MAX over an empty table still returns one row holding NULL, which becomes id 1; a
         ' highest id of 41 shows 42. The shown id is only a preview, since the insert does not
         ' send an id.
-        Dim ag As New SqlCommand("select max(id) from doctor", SQLConn)
+        Dim cmd As New SqlCommand("select max(id) from doctor", SQLConn)
 
-        Dim dr1 As SqlDataReader = ag.ExecuteReader
+        Dim dr1 As SqlDataReader = cmd.ExecuteReader
 
         If dr1.HasRows Then
             While dr1.Read
 
                 If Not IsDBNull(dr1.Item(0)) Then
 
-                    sid = dr1.Item(0) + 1
+                    id = dr1.Item(0) + 1
 
                 Else
 
-                    sid = 1
+                    id = 1
 
                 End If
 
@@ -47,7 +45,7 @@ Public Class doctor
 
         SQLConn.Close()
 
-        Return sid
+        Return id
 
     End Function
 

@@ -21,15 +21,15 @@ Public Class dose
 
         Conn_Dbase()
         Dim d_com As SqlClient.SqlCommand = New SqlClient.SqlCommand("select max(id) from dose", SQLConn)
-        Dim d_com_obj As SqlClient.SqlDataReader
+        Dim d_reader As SqlClient.SqlDataReader
 
-        d_com_obj = d_com.ExecuteReader
+        d_reader = d_com.ExecuteReader
 
-        If d_com_obj.HasRows Then
-            Do While d_com_obj.Read
-                If Not IsDBNull(d_com_obj.Item(0)) Then
+        If d_reader.HasRows Then
+            Do While d_reader.Read
+                If Not IsDBNull(d_reader.Item(0)) Then
 
-                    d_id = d_com_obj.Item(0) + 1
+                    d_id = d_reader.Item(0) + 1
 
                 Else
 
@@ -83,17 +83,17 @@ Public Class dose
 
             Dim d_com As SqlClient.SqlCommand = New SqlClient.SqlCommand("select * from dose", SQLConn)
 
-            Dim d_com_obj As SqlClient.SqlDataReader
+            Dim d_reader As SqlClient.SqlDataReader
 
-            d_com_obj = d_com.ExecuteReader
+            d_reader = d_com.ExecuteReader
 
-            If d_com_obj.HasRows Then
-                Do While d_com_obj.Read
+            If d_reader.HasRows Then
+                Do While d_reader.Read
 
                     DataGridView1.Rows.Add()
 
-                    DataGridView1.Rows(i).Cells(0).Value = d_com_obj.Item(0).ToString
-                    DataGridView1.Rows(i).Cells(1).Value = d_com_obj.Item(1).ToString
+                    DataGridView1.Rows(i).Cells(0).Value = d_reader.Item(0).ToString
+                    DataGridView1.Rows(i).Cells(1).Value = d_reader.Item(1).ToString
                     i = i + 1
 
                 Loop
@@ -284,16 +284,16 @@ Public Class dose
 
             Dim e_selectinfo As SqlClient.SqlCommand = New SqlClient.SqlCommand("select * from dose where id=" & Integer.Parse(sid), SQLConn)
 
-            Dim e_selectinfo_obj As SqlClient.SqlDataReader
+            Dim e_selectinfo_reader As SqlClient.SqlDataReader
 
-            e_selectinfo_obj = e_selectinfo.ExecuteReader
+            e_selectinfo_reader = e_selectinfo.ExecuteReader
 
-            If e_selectinfo_obj.HasRows Then
+            If e_selectinfo_reader.HasRows Then
 
-                Do While e_selectinfo_obj.Read
+                Do While e_selectinfo_reader.Read
 
-                    txt_did.Text = e_selectinfo_obj.Item(0).ToString
-                    txt_dnm.Text = e_selectinfo_obj.Item(1).ToString
+                    txt_did.Text = e_selectinfo_reader.Item(0).ToString
+                    txt_dnm.Text = e_selectinfo_reader.Item(1).ToString
 
                 Loop
 

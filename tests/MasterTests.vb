@@ -88,7 +88,7 @@ Public Class MasterTests
     <Fact>
     Public Sub Diagnosis_SavesOpensUpdatesAndDeletes()
         Dim f = Opened(Of diagnosis)()
-        RoundTrip(f.t_dianosisis, f.t_diagnosisname, f.Button1, f.Button1, f.Button3, f.Button4, f.Button2, f.DataGridView1, "diagnosis1", "name")
+        RoundTrip(f.t_diagnosisid, f.t_diagnosisname, f.Button1, f.Button1, f.Button3, f.Button4, f.Button2, f.DataGridView1, "diagnosis1", "name")
     End Sub
 
     <Fact>
