@@ -143,99 +143,99 @@ Partial Public Class Form1
             '>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>insert record<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<
             If sid = 0 Then
                 Dim cmd1 As New SqlCommand("insert into data(regno,date,name,addr,sex,age,bgroup,weight,doa,dod,underdr,referredbydr,diagnosis,operation,allergies,history,type,typedate,surgeondr,anaesthetistdr,anaesthetia,hb,esr,tc,ecg,decho,xray,screative,uriner,hiv,f,pp,fandp,treatment,opdon) values(@regno,@date,@name,@addr,@sex,@age,@bgroup,@weight,@doa,@dod,@underdr,@referredbydr,@diagnosis,@operation,@allergies,@history,@type,@typedate,@surgeondr,@anaesthetistdr,@anaesthetia,@hb,@esr,@tc,@ecg,@decho,@xray,@screative,@uriner,@hiv,@f,@pp,@fandp,@treatment,@opdon)", SQLConn)
-                cmd1.Parameters.Add("@regno", SqlDbType.VarChar).Value = t_regno.Text.Trim.ToString
+                cmd1.Parameters.Add("@regno", SqlDbType.VarChar).Value = t_regno.Text.Trim
                 cmd1.Parameters.Add("@date", SqlDbType.DateTime).Value = c_date.Value
-                cmd1.Parameters.Add("@name", SqlDbType.VarChar).Value = t_name.Text.Trim.ToString
-                cmd1.Parameters.Add("@addr", SqlDbType.VarChar).Value = t_addr.Text.Trim.ToString
+                cmd1.Parameters.Add("@name", SqlDbType.VarChar).Value = t_name.Text.Trim
+                cmd1.Parameters.Add("@addr", SqlDbType.VarChar).Value = t_addr.Text.Trim
                 ' One of the two radio buttons is always checked (sex1 is set on load), so @sex
                 ' always gets one of their texts.
                 If sex1.Checked = True Then
-                    cmd1.Parameters.Add("@sex", SqlDbType.VarChar).Value = sex1.Text.ToString
+                    cmd1.Parameters.Add("@sex", SqlDbType.VarChar).Value = sex1.Text
                 Else
-                    cmd1.Parameters.Add("@sex", SqlDbType.VarChar).Value = sex2.Text.ToString
+                    cmd1.Parameters.Add("@sex", SqlDbType.VarChar).Value = sex2.Text
                 End If
-                cmd1.Parameters.Add("@age", SqlDbType.VarChar).Value = t_age.Text.Trim.ToString
-                cmd1.Parameters.Add("@bgroup", SqlDbType.VarChar).Value = c_bgroup.Text.Trim.ToString
-                cmd1.Parameters.Add("@weight", SqlDbType.VarChar).Value = t_weight.Text.Trim.ToString
+                cmd1.Parameters.Add("@age", SqlDbType.VarChar).Value = t_age.Text.Trim
+                cmd1.Parameters.Add("@bgroup", SqlDbType.VarChar).Value = c_bgroup.Text.Trim
+                cmd1.Parameters.Add("@weight", SqlDbType.VarChar).Value = t_weight.Text.Trim
                 cmd1.Parameters.Add("@doa", SqlDbType.DateTime).Value = c_doa.Value
                 cmd1.Parameters.Add("@dod", SqlDbType.DateTime).Value = c_dod.Value
-                cmd1.Parameters.Add("@underdr", SqlDbType.VarChar).Value = c_underdr.Text.Trim.ToString
-                cmd1.Parameters.Add("@referredbydr", SqlDbType.VarChar).Value = c_referredbydr.Text.Trim.ToString
-                cmd1.Parameters.Add("@diagnosis", SqlDbType.VarChar).Value = c_diagnosis.Text.Trim.ToString
-                cmd1.Parameters.Add("@operation", SqlDbType.VarChar).Value = c_operation.Text.Trim.ToString
-                cmd1.Parameters.Add("@allergies", SqlDbType.VarChar).Value = t_allergies.Text.Trim.ToString
-                cmd1.Parameters.Add("@history", SqlDbType.VarChar).Value = t_history.Text.Trim.ToString
+                cmd1.Parameters.Add("@underdr", SqlDbType.VarChar).Value = c_underdr.Text.Trim
+                cmd1.Parameters.Add("@referredbydr", SqlDbType.VarChar).Value = c_referredbydr.Text.Trim
+                cmd1.Parameters.Add("@diagnosis", SqlDbType.VarChar).Value = c_diagnosis.Text.Trim
+                cmd1.Parameters.Add("@operation", SqlDbType.VarChar).Value = c_operation.Text.Trim
+                cmd1.Parameters.Add("@allergies", SqlDbType.VarChar).Value = t_allergies.Text.Trim
+                cmd1.Parameters.Add("@history", SqlDbType.VarChar).Value = t_history.Text.Trim
                 ' As with sex, one of the type buttons is always checked, starting with type1.
                 If type1.Checked = True Then
-                    cmd1.Parameters.Add("@type", SqlDbType.VarChar).Value = type1.Text.ToString
+                    cmd1.Parameters.Add("@type", SqlDbType.VarChar).Value = type1.Text
                 Else
-                    cmd1.Parameters.Add("@type", SqlDbType.VarChar).Value = type2.Text.ToString
+                    cmd1.Parameters.Add("@type", SqlDbType.VarChar).Value = type2.Text
                 End If
                 cmd1.Parameters.Add("@typedate", SqlDbType.DateTime).Value = c_typedate.Value
-                cmd1.Parameters.Add("@surgeondr", SqlDbType.VarChar).Value = c_surgeondr.Text.Trim.ToString
-                cmd1.Parameters.Add("@anaesthetistdr", SqlDbType.VarChar).Value = c_anaesthetistdr.Text.Trim.ToString
-                cmd1.Parameters.Add("@anaesthetia", SqlDbType.VarChar).Value = c_anaesthetia.Text.Trim.ToString
-                cmd1.Parameters.Add("@hb", SqlDbType.VarChar).Value = t_hb.Text.Trim.ToString
-                cmd1.Parameters.Add("@esr", SqlDbType.VarChar).Value = t_esr.Text.Trim.ToString
-                cmd1.Parameters.Add("@tc", SqlDbType.VarChar).Value = t_tc.Text.Trim.ToString
-                cmd1.Parameters.Add("@ecg", SqlDbType.VarChar).Value = t_ecg.Text.Trim.ToString
-                cmd1.Parameters.Add("@decho", SqlDbType.VarChar).Value = t_decho.Text.Trim.ToString
-                cmd1.Parameters.Add("@xray", SqlDbType.VarChar).Value = t_xray.Text.Trim.ToString
-                cmd1.Parameters.Add("@screative", SqlDbType.VarChar).Value = t_screative.Text.Trim.ToString
-                cmd1.Parameters.Add("@uriner", SqlDbType.VarChar).Value = t_uriner.Text.Trim.ToString
-                cmd1.Parameters.Add("@hiv", SqlDbType.VarChar).Value = t_hiv.Text.Trim.ToString
-                cmd1.Parameters.Add("@f", SqlDbType.VarChar).Value = t_f.Text.Trim.ToString
-                cmd1.Parameters.Add("@pp", SqlDbType.VarChar).Value = t_pp.Text.Trim.ToString
-                cmd1.Parameters.Add("@fandp", SqlDbType.VarChar).Value = t_fandp.Text.Trim.ToString
-                cmd1.Parameters.Add("@treatment", SqlDbType.VarChar).Value = t_treatment.Text.Trim.ToString
-                cmd1.Parameters.Add("@opdon", SqlDbType.VarChar).Value = t_opdon.Text.Trim.ToString
+                cmd1.Parameters.Add("@surgeondr", SqlDbType.VarChar).Value = c_surgeondr.Text.Trim
+                cmd1.Parameters.Add("@anaesthetistdr", SqlDbType.VarChar).Value = c_anaesthetistdr.Text.Trim
+                cmd1.Parameters.Add("@anaesthetia", SqlDbType.VarChar).Value = c_anaesthetia.Text.Trim
+                cmd1.Parameters.Add("@hb", SqlDbType.VarChar).Value = t_hb.Text.Trim
+                cmd1.Parameters.Add("@esr", SqlDbType.VarChar).Value = t_esr.Text.Trim
+                cmd1.Parameters.Add("@tc", SqlDbType.VarChar).Value = t_tc.Text.Trim
+                cmd1.Parameters.Add("@ecg", SqlDbType.VarChar).Value = t_ecg.Text.Trim
+                cmd1.Parameters.Add("@decho", SqlDbType.VarChar).Value = t_decho.Text.Trim
+                cmd1.Parameters.Add("@xray", SqlDbType.VarChar).Value = t_xray.Text.Trim
+                cmd1.Parameters.Add("@screative", SqlDbType.VarChar).Value = t_screative.Text.Trim
+                cmd1.Parameters.Add("@uriner", SqlDbType.VarChar).Value = t_uriner.Text.Trim
+                cmd1.Parameters.Add("@hiv", SqlDbType.VarChar).Value = t_hiv.Text.Trim
+                cmd1.Parameters.Add("@f", SqlDbType.VarChar).Value = t_f.Text.Trim
+                cmd1.Parameters.Add("@pp", SqlDbType.VarChar).Value = t_pp.Text.Trim
+                cmd1.Parameters.Add("@fandp", SqlDbType.VarChar).Value = t_fandp.Text.Trim
+                cmd1.Parameters.Add("@treatment", SqlDbType.VarChar).Value = t_treatment.Text.Trim
+                cmd1.Parameters.Add("@opdon", SqlDbType.VarChar).Value = t_opdon.Text.Trim
                 cmd1.ExecuteNonQuery()
             Else
                 '>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>update record<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<
                 Dim cmd As New SqlCommand("update data set regno=@regno,date=@date,name=@name,addr=@addr,sex=@sex,age=@age,bgroup=@bgroup,weight=@weight,doa=@doa,dod=@dod,underdr=@underdr,referredbydr=@referredbydr,diagnosis=@diagnosis,operation=@operation,allergies=@allergies,history=@history,type=@type,typedate=@typedate,surgeondr=@surgeondr,anaesthetistdr=@anaesthetistdr,anaesthetia=@anaesthetia,hb=@hb,esr=@esr,tc=@tc,ecg=@ecg,decho=@decho,xray=@xray,screative=@screative,uriner=@uriner,hiv=@hiv,f=@f,pp=@pp,fandp=@fandp,treatment=@treatment,opdon=@opdon where id=" & Integer.Parse(t_id.Text), SQLConn)
-                cmd.Parameters.Add("@regno", SqlDbType.VarChar).Value = t_regno.Text.Trim.ToString
+                cmd.Parameters.Add("@regno", SqlDbType.VarChar).Value = t_regno.Text.Trim
                 cmd.Parameters.Add("@date", SqlDbType.DateTime).Value = c_date.Value
-                cmd.Parameters.Add("@name", SqlDbType.VarChar).Value = t_name.Text.Trim.ToString
-                cmd.Parameters.Add("@addr", SqlDbType.VarChar).Value = t_addr.Text.Trim.ToString
+                cmd.Parameters.Add("@name", SqlDbType.VarChar).Value = t_name.Text.Trim
+                cmd.Parameters.Add("@addr", SqlDbType.VarChar).Value = t_addr.Text.Trim
                 If sex1.Checked = True Then
-                    cmd.Parameters.Add("@sex", SqlDbType.VarChar).Value = sex1.Text.ToString
+                    cmd.Parameters.Add("@sex", SqlDbType.VarChar).Value = sex1.Text
                 Else
-                    cmd.Parameters.Add("@sex", SqlDbType.VarChar).Value = sex2.Text.ToString
+                    cmd.Parameters.Add("@sex", SqlDbType.VarChar).Value = sex2.Text
                 End If
-                cmd.Parameters.Add("@age", SqlDbType.VarChar).Value = t_age.Text.Trim.ToString
-                cmd.Parameters.Add("@bgroup", SqlDbType.VarChar).Value = c_bgroup.Text.Trim.ToString
-                cmd.Parameters.Add("@weight", SqlDbType.VarChar).Value = t_weight.Text.Trim.ToString
+                cmd.Parameters.Add("@age", SqlDbType.VarChar).Value = t_age.Text.Trim
+                cmd.Parameters.Add("@bgroup", SqlDbType.VarChar).Value = c_bgroup.Text.Trim
+                cmd.Parameters.Add("@weight", SqlDbType.VarChar).Value = t_weight.Text.Trim
                 cmd.Parameters.Add("@doa", SqlDbType.DateTime).Value = c_doa.Value
                 cmd.Parameters.Add("@dod", SqlDbType.DateTime).Value = c_dod.Value
-                cmd.Parameters.Add("@underdr", SqlDbType.VarChar).Value = c_underdr.Text.Trim.ToString
-                cmd.Parameters.Add("@referredbydr", SqlDbType.VarChar).Value = c_referredbydr.Text.Trim.ToString
-                cmd.Parameters.Add("@diagnosis", SqlDbType.VarChar).Value = c_diagnosis.Text.Trim.ToString
-                cmd.Parameters.Add("@operation", SqlDbType.VarChar).Value = c_operation.Text.Trim.ToString
-                cmd.Parameters.Add("@allergies", SqlDbType.VarChar).Value = t_allergies.Text.Trim.ToString
-                cmd.Parameters.Add("@history", SqlDbType.VarChar).Value = t_history.Text.Trim.ToString
+                cmd.Parameters.Add("@underdr", SqlDbType.VarChar).Value = c_underdr.Text.Trim
+                cmd.Parameters.Add("@referredbydr", SqlDbType.VarChar).Value = c_referredbydr.Text.Trim
+                cmd.Parameters.Add("@diagnosis", SqlDbType.VarChar).Value = c_diagnosis.Text.Trim
+                cmd.Parameters.Add("@operation", SqlDbType.VarChar).Value = c_operation.Text.Trim
+                cmd.Parameters.Add("@allergies", SqlDbType.VarChar).Value = t_allergies.Text.Trim
+                cmd.Parameters.Add("@history", SqlDbType.VarChar).Value = t_history.Text.Trim
                 If type1.Checked = True Then
-                    cmd.Parameters.Add("@type", SqlDbType.VarChar).Value = type1.Text.ToString
+                    cmd.Parameters.Add("@type", SqlDbType.VarChar).Value = type1.Text
                 Else
-                    cmd.Parameters.Add("@type", SqlDbType.VarChar).Value = type2.Text.ToString
+                    cmd.Parameters.Add("@type", SqlDbType.VarChar).Value = type2.Text
                 End If
                 cmd.Parameters.Add("@typedate", SqlDbType.DateTime).Value = c_typedate.Value
-                cmd.Parameters.Add("@surgeondr", SqlDbType.VarChar).Value = c_surgeondr.Text.Trim.ToString
-                cmd.Parameters.Add("@anaesthetistdr", SqlDbType.VarChar).Value = c_anaesthetistdr.Text.Trim.ToString
-                cmd.Parameters.Add("@anaesthetia", SqlDbType.VarChar).Value = c_anaesthetia.Text.Trim.ToString
-                cmd.Parameters.Add("@hb", SqlDbType.VarChar).Value = t_hb.Text.Trim.ToString
-                cmd.Parameters.Add("@esr", SqlDbType.VarChar).Value = t_esr.Text.Trim.ToString
-                cmd.Parameters.Add("@tc", SqlDbType.VarChar).Value = t_tc.Text.Trim.ToString
-                cmd.Parameters.Add("@ecg", SqlDbType.VarChar).Value = t_ecg.Text.Trim.ToString
-                cmd.Parameters.Add("@decho", SqlDbType.VarChar).Value = t_decho.Text.Trim.ToString
-                cmd.Parameters.Add("@xray", SqlDbType.VarChar).Value = t_xray.Text.Trim.ToString
-                cmd.Parameters.Add("@screative", SqlDbType.VarChar).Value = t_screative.Text.Trim.ToString
-                cmd.Parameters.Add("@uriner", SqlDbType.VarChar).Value = t_uriner.Text.Trim.ToString
-                cmd.Parameters.Add("@hiv", SqlDbType.VarChar).Value = t_hiv.Text.Trim.ToString
-                cmd.Parameters.Add("@f", SqlDbType.VarChar).Value = t_f.Text.Trim.ToString
-                cmd.Parameters.Add("@pp", SqlDbType.VarChar).Value = t_pp.Text.Trim.ToString
-                cmd.Parameters.Add("@fandp", SqlDbType.VarChar).Value = t_fandp.Text.Trim.ToString
-                cmd.Parameters.Add("@treatment", SqlDbType.VarChar).Value = t_treatment.Text.Trim.ToString
-                cmd.Parameters.Add("@opdon", SqlDbType.VarChar).Value = t_opdon.Text.Trim.ToString
+                cmd.Parameters.Add("@surgeondr", SqlDbType.VarChar).Value = c_surgeondr.Text.Trim
+                cmd.Parameters.Add("@anaesthetistdr", SqlDbType.VarChar).Value = c_anaesthetistdr.Text.Trim
+                cmd.Parameters.Add("@anaesthetia", SqlDbType.VarChar).Value = c_anaesthetia.Text.Trim
+                cmd.Parameters.Add("@hb", SqlDbType.VarChar).Value = t_hb.Text.Trim
+                cmd.Parameters.Add("@esr", SqlDbType.VarChar).Value = t_esr.Text.Trim
+                cmd.Parameters.Add("@tc", SqlDbType.VarChar).Value = t_tc.Text.Trim
+                cmd.Parameters.Add("@ecg", SqlDbType.VarChar).Value = t_ecg.Text.Trim
+                cmd.Parameters.Add("@decho", SqlDbType.VarChar).Value = t_decho.Text.Trim
+                cmd.Parameters.Add("@xray", SqlDbType.VarChar).Value = t_xray.Text.Trim
+                cmd.Parameters.Add("@screative", SqlDbType.VarChar).Value = t_screative.Text.Trim
+                cmd.Parameters.Add("@uriner", SqlDbType.VarChar).Value = t_uriner.Text.Trim
+                cmd.Parameters.Add("@hiv", SqlDbType.VarChar).Value = t_hiv.Text.Trim
+                cmd.Parameters.Add("@f", SqlDbType.VarChar).Value = t_f.Text.Trim
+                cmd.Parameters.Add("@pp", SqlDbType.VarChar).Value = t_pp.Text.Trim
+                cmd.Parameters.Add("@fandp", SqlDbType.VarChar).Value = t_fandp.Text.Trim
+                cmd.Parameters.Add("@treatment", SqlDbType.VarChar).Value = t_treatment.Text.Trim
+                cmd.Parameters.Add("@opdon", SqlDbType.VarChar).Value = t_opdon.Text.Trim
                 cmd.ExecuteNonQuery()
             End If
         Catch ex As Exception
@@ -255,7 +255,7 @@ Partial Public Class Form1
         Try
             ' This update has no WHERE clause, so every row of the report table gets this id.
             Dim cmd2 As New SqlCommand("update report set id=" & Integer.Parse(t_id.Text), SQLConn)
-            cmd2.Parameters.Add("@id", SqlDbType.VarChar).Value = t_id.Text.Trim.ToString
+            cmd2.Parameters.Add("@id", SqlDbType.VarChar).Value = t_id.Text.Trim
             cmd2.ExecuteNonQuery()
 
         Catch ex As Exception
@@ -279,7 +279,7 @@ Partial Public Class Form1
             If sid <> 0 Then
                 Try
                     Call Conn_Dbase()
-                    Dim cmd As New SqlCommand("delete from data where id=" & Integer.Parse(sid), SQLConn)
+                    Dim cmd As New SqlCommand("delete from data where id=" & sid, SQLConn)
                     cmd.ExecuteNonQuery()
                     ' The grid row goes once the record is gone; the row index was set by the last
                     ' cell click.
@@ -320,7 +320,7 @@ Partial Public Class Form1
             ' Sets the id in the report table to the case on screen before the report form opens,
             ' so the printout shows this case.
             Dim cmd2 As New SqlCommand("update report set id=" & Integer.Parse(t_id.Text), SQLConn)
-            cmd2.Parameters.Add("@id", SqlDbType.VarChar).Value = t_id.Text.Trim.ToString
+            cmd2.Parameters.Add("@id", SqlDbType.VarChar).Value = t_id.Text.Trim
             cmd2.ExecuteNonQuery()
 
         Catch ex As Exception
@@ -410,7 +410,7 @@ Partial Public Class Form1
             ' The ordinals below follow the column order of the data table, with id at 0 and the
             ' columns after it in the same order as the insert list. Adding or reordering columns
             ' shifts every one of them.
-            com = New SqlCommand("select * from data where id=" & Integer.Parse(sid), SQLConn)
+            com = New SqlCommand("select * from data where id=" & sid, SQLConn)
             reader = com.ExecuteReader
             If reader.HasRows = True Then
                 While reader.Read
@@ -517,11 +517,6 @@ Partial Public Class Form1
 
     Private Sub DateTimePicker1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateTimePicker1.ValueChanged
         'to choose one particular day and view records of that particular day
-        Dim l As String = DateTimePicker1.Value.ToString
-        Dim x As Date
-        ' Converting the picker value to text and back to a Date uses the current culture both
-        ' ways, so the day stays the same.
-        x = l
         DataGridView1.Rows.Clear()
         DataGridView1.Refresh()
         Dim row As Integer
@@ -537,7 +532,7 @@ Partial Public Class Form1
             com = New SqlCommand("select id,regno,date,name,doa,dod,diagnosis,operation from data where CAST(FLOOR(CAST(date as FLOAT))AS DATETIME)=@day", SQLConn)
             ' @day goes as a datetime at midnight of the picked day, so the time of day set in the
             ' picker has no effect and the server reads no date text in the client's order.
-            com.Parameters.Add("@day", SqlDbType.DateTime).Value = x.Date
+            com.Parameters.Add("@day", SqlDbType.DateTime).Value = DateTimePicker1.Value.Date
             reader = com.ExecuteReader
             If reader.HasRows = True Then
                 While reader.Read

@@ -27,18 +27,18 @@ Public Class diagnosis
     ''' </summary>
     Private Function clearinfo() As Integer
         Conn_Dbase() : t_diagnosisid.Text = "" : t_diagnosisname.Text = "" : t_diagnosisname.Focus() : t_diagnosisid.Text = get_id()
-        sid = 0 : : index = -1
+        sid = 0 : index = -1
         SQLConn.Close()
     End Function
     Private Sub t_diagnosisid_keydown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles t_diagnosisid.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             t_diagnosisname.Focus()
         End If
     End Sub
 
     Private Sub t_diagnosisname_keydown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles t_diagnosisname.KeyDown
         ' Enter moves on to Save, so a name can be entered without the mouse.
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             Button1.Focus()
         End If
     End Sub
@@ -54,13 +54,13 @@ Public Class diagnosis
             If sid = 0 Then
                 'insert vlaues to diagnosis table
                 Dim cmd = New SqlClient.SqlCommand("insert into diagnosis1(name) values(@name)", SQLConn)
-                cmd.Parameters.Add("@name", SqlDbType.VarChar).Value = t_diagnosisname.Text.Trim().ToString()
+                cmd.Parameters.Add("@name", SqlDbType.VarChar).Value = t_diagnosisname.Text.Trim()
                 cmd.ExecuteNonQuery()
             Else
                 ' The id comes from the Id box, which CellClick filled from the database row.
                 ' Non-numeric text makes Parse throw, and the Catch shows that message.
-                Dim cmd1 = New SqlClient.SqlCommand("update diagnosis1 set name=@name where id=" & Int32.Parse(t_diagnosisid.Text) & "", SQLConn)
-                cmd1.Parameters.Add("@name", SqlDbType.VarChar).Value = t_diagnosisname.Text.Trim().ToString()
+                Dim cmd1 = New SqlClient.SqlCommand("update diagnosis1 set name=@name where id=" & Int32.Parse(t_diagnosisid.Text), SQLConn)
+                cmd1.Parameters.Add("@name", SqlDbType.VarChar).Value = t_diagnosisname.Text.Trim()
                 cmd1.ExecuteNonQuery()
             End If
         Catch ex As Exception : MsgBox(ex.ToString())
@@ -85,7 +85,7 @@ Public Class diagnosis
                 Else
                     Try
                         Conn_Dbase()
-                        Dim SQLComm1 = New SqlClient.SqlCommand("delete from diagnosis1 where id=" & Int32.Parse(sid) & "", SQLConn)
+                        Dim SQLComm1 = New SqlClient.SqlCommand("delete from diagnosis1 where id=" & sid, SQLConn)
                         SQLComm1.ExecuteNonQuery()
                         ' The grid row goes once the record is gone, using the index saved by
                         ' CellClick.
@@ -158,7 +158,7 @@ Public Class diagnosis
             Else
                 sid = DataGridView1.Rows(e.RowIndex).Cells(0).Value
                 Conn_Dbase()
-                Dim cmd = New SqlClient.SqlCommand("select * from diagnosis1 where id=" & Int32.Parse(sid) & "", SQLConn)
+                Dim cmd = New SqlClient.SqlCommand("select * from diagnosis1 where id=" & sid, SQLConn)
                 Dim rd = cmd.ExecuteReader()
                 If rd.HasRows Then
                     While rd.Read()

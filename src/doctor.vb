@@ -115,15 +115,15 @@ Public Class doctor
         Try
             If sid = 0 Then
                 Dim cmd As New SqlCommand("insert into doctor(name,type) values(@name,@type)", SQLConn)
-                cmd.Parameters.Add("@name", SqlDbType.VarChar).Value = doctor_name.Text.Trim.ToString
-                cmd.Parameters.Add("@type", SqlDbType.VarChar).Value = doctor_type.Text.Trim.ToString
+                cmd.Parameters.Add("@name", SqlDbType.VarChar).Value = doctor_name.Text.Trim
+                cmd.Parameters.Add("@type", SqlDbType.VarChar).Value = doctor_type.Text.Trim
                 cmd.ExecuteNonQuery()
             Else
                 ' The target id comes from doctor_id, which CellClick filled from the selected
                 ' record.
                 Dim cmd As New SqlCommand("update doctor set name=@name,type=@type where id=" & Integer.Parse(doctor_id.Text), SQLConn)
-                cmd.Parameters.Add("@name", SqlDbType.VarChar).Value = doctor_name.Text.Trim.ToString
-                cmd.Parameters.Add("@type", SqlDbType.VarChar).Value = doctor_type.Text.Trim.ToString
+                cmd.Parameters.Add("@name", SqlDbType.VarChar).Value = doctor_name.Text.Trim
+                cmd.Parameters.Add("@type", SqlDbType.VarChar).Value = doctor_type.Text.Trim
                 cmd.ExecuteNonQuery()
             End If
 
@@ -149,12 +149,12 @@ Public Class doctor
             clearinfo()
         Else
             'display message box if truth then proceed delete process
-            If MsgBox("Are you sure you want to delete the selected record ", MsgBoxStyle.Question Or MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.OkCancel, "Confirm Delete") = MsgBoxResult.Yes Then
+            If MsgBox("Are you sure you want to delete the selected record ", MsgBoxStyle.Question + MsgBoxStyle.YesNoCancel, "Confirm Delete") = MsgBoxResult.Yes Then
                 If sid = 0 Then
                 Else
                     Try
                         Conn_Dbase()
-                        Dim cmd As New SqlCommand("delete from doctor where id=" & Integer.Parse(sid), SQLConn)
+                        Dim cmd As New SqlCommand("delete from doctor where id=" & sid, SQLConn)
                         cmd.ExecuteNonQuery()
                         'delete the selected row once the record is gone
                         DataGridView1.Rows.RemoveAt(index)
@@ -252,7 +252,7 @@ Public Class doctor
             sid = DataGridView1.Rows(e.RowIndex).Cells(0).Value
             Conn_Dbase()
 
-            Dim cmd1 As New SqlCommand("select * from doctor where id=" & Integer.Parse(sid), SQLConn)
+            Dim cmd1 As New SqlCommand("select * from doctor where id=" & sid, SQLConn)
 
             Dim dr1 As SqlDataReader = cmd1.ExecuteReader
 

@@ -152,7 +152,7 @@ Public Class dose
             ' sid decides between insert and update, so it must be reset after each save.
             If sid = 0 Then
                 Dim e_saveinfo As SqlClient.SqlCommand = New SqlClient.SqlCommand("insert into dose(dose_type) values(@dose_type)", SQLConn)
-                e_saveinfo.Parameters.Add("@dose_type", SqlDbType.VarChar).Value = txt_dnm.Text.Trim().ToString()
+                e_saveinfo.Parameters.Add("@dose_type", SqlDbType.VarChar).Value = txt_dnm.Text.Trim()
                 e_saveinfo.ExecuteNonQuery()
 
 
@@ -160,7 +160,7 @@ Public Class dose
 
                 ' The id comes from txt_did, which a grid click fills from the database row.
                 Dim e_saveinfo As SqlClient.SqlCommand = New SqlClient.SqlCommand("update dose set dose_type=@dose_type where id=" & Integer.Parse(txt_did.Text), SQLConn)
-                e_saveinfo.Parameters.Add("@dose_type", SqlDbType.VarChar).Value = txt_dnm.Text.Trim().ToString()
+                e_saveinfo.Parameters.Add("@dose_type", SqlDbType.VarChar).Value = txt_dnm.Text.Trim()
                 e_saveinfo.ExecuteNonQuery()
 
 
@@ -209,7 +209,7 @@ Public Class dose
                     Try
                         Conn_Dbase()
 
-                        Dim d_comobj As New SqlClient.SqlCommand("delete from dose where id=" & Integer.Parse(sid), SQLConn)
+                        Dim d_comobj As New SqlClient.SqlCommand("delete from dose where id=" & sid, SQLConn)
                         d_comobj.ExecuteNonQuery()
 
                         d_comobj.Dispose()
@@ -282,7 +282,7 @@ Public Class dose
 
             Conn_Dbase()
 
-            Dim e_selectinfo As SqlClient.SqlCommand = New SqlClient.SqlCommand("select * from dose where id=" & Integer.Parse(sid), SQLConn)
+            Dim e_selectinfo As SqlClient.SqlCommand = New SqlClient.SqlCommand("select * from dose where id=" & sid, SQLConn)
 
             Dim e_selectinfo_reader As SqlClient.SqlDataReader
 

@@ -112,12 +112,12 @@ Public Class tablet
             If sid = 0 Then
                 Dim cmd As SqlClient.SqlCommand
                 cmd = New SqlClient.SqlCommand("insert into tablet(tablet_nm) values(@tablet_nm)", SQLConn)
-                cmd.Parameters.Add("@tablet_nm", SqlDbType.VarChar).Value = Me.txt_tnm.Text.Trim().ToString()
+                cmd.Parameters.Add("@tablet_nm", SqlDbType.VarChar).Value = Me.txt_tnm.Text.Trim()
                 cmd.ExecuteNonQuery()
             Else
                 Dim cmd As SqlClient.SqlCommand
                 cmd = New SqlClient.SqlCommand("update tablet set tablet_nm=@tablet_nm where id=" & Integer.Parse(txt_tid.Text), SQLConn)
-                cmd.Parameters.Add("@tablet_nm", SqlDbType.VarChar).Value = Me.txt_tnm.Text.Trim().ToString
+                cmd.Parameters.Add("@tablet_nm", SqlDbType.VarChar).Value = Me.txt_tnm.Text.Trim()
                 cmd.ExecuteNonQuery()
             End If
 
@@ -141,13 +141,13 @@ Public Class tablet
             clearinfo()
             Exit Sub
         End If
-        If MsgBox("Are you sure you want to delete the selected record ", MsgBoxStyle.Question + MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.OkCancel, "Confirm Delete") = MsgBoxResult.Yes Then
+        If MsgBox("Are you sure you want to delete the selected record ", MsgBoxStyle.Question + MsgBoxStyle.YesNoCancel, "Confirm Delete") = MsgBoxResult.Yes Then
             If sid = 0 Then
             Else
                 Try
                     Conn_Dbase()
                     Dim cmd As SqlClient.SqlCommand
-                    cmd = New SqlClient.SqlCommand("delete from tablet where id=" & Integer.Parse(sid), SQLConn)
+                    cmd = New SqlClient.SqlCommand("delete from tablet where id=" & sid, SQLConn)
                     cmd.ExecuteNonQuery()
                     ' The grid row goes once the record is gone.
                     DataGridView1.Rows.RemoveAt(index)
@@ -212,7 +212,7 @@ Public Class tablet
             Conn_Dbase()
             Dim RST As SqlClient.SqlDataReader
             Dim cmd As SqlClient.SqlCommand
-            cmd = New SqlClient.SqlCommand("select * from tablet where id=" & Integer.Parse(sid), SQLConn)
+            cmd = New SqlClient.SqlCommand("select * from tablet where id=" & sid, SQLConn)
             RST = cmd.ExecuteReader
             If RST.HasRows() Then
                 Do While RST.Read()
